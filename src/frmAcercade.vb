@@ -1,0 +1,28 @@
+Public NotInheritable Class frmAcercade
+
+    Private Sub acercaDe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        'la version la cogemos directamente aqui con My.Application.Info.Version.ToString
+        Me.lblVersion.Text = My.Application.Info.Version.ToString
+
+    End Sub
+
+    Private Sub btnSalir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSalir.Click
+        ' The button's DialogResult already closes a modal dialog; this call is what closes the
+        ' form when it is shown modeless with Show.
+        Me.Close()
+    End Sub
+
+    Private Sub llEnlace_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llEnlaceIxtavel.LinkClicked
+        ' Opens the default browser through shell execution, the .NET Framework default.
+        Process.Start("http://texttohtml.codeplex.com")
+    End Sub
+
+    Private Sub llIconoPrincipal_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llIconoPrincipal.LinkClicked
+        Process.Start("http://www.oxygen-icons.org")
+    End Sub
+
+    Private Sub llblFatcow_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llblFatcow.LinkClicked
+        Process.Start("http://www.fatcow.com/free-icons/")
+    End Sub
+End Class
