@@ -111,6 +111,14 @@ Public Class frmPrincipal
         'Traducimos
         cargarIdioma()
         cargarEstilo()
+        ' Mono da a cada TextBox un menú contextual propio, que se mostraría en lugar de cmsMenu
+        txtTexto.ContextMenu = Nothing
+        txtHtml.ContextMenu = Nothing
+        ' Mono solo atiende los atajos de los elementos que ya los tienen al entrar en el menú
+        Dim arElementos(cmsMenu.Items.Count - 1) As ToolStripItem
+        cmsMenu.Items.CopyTo(arElementos, 0)
+        cmsMenu.Items.Clear()
+        cmsMenu.Items.AddRange(arElementos)
         'Creamos texto descriptivo
         Me.Text = "Texto to HTML " & My.Application.Info.Version.ToString
     End Sub
