@@ -94,11 +94,11 @@ Public Class frmExportar
             ' With no typed title, the file name is used without its folder or extension. Example:
             ' "C:\web\pagina.html" gives a start of 6 + 1 = 7 and a count of 18 - 7 - 5 = 6, so
             ' "pagina". The count assumes the name ends in the five characters ".html". Without a
-            ' backslash the start is 0.
+            ' folder separator (the backslash on Windows, "/" under Mono) the start is 0.
             Dim iCantidad As Integer = 0
 
             'Obtnemos la posición inical. Debemos sumar 1 a la posición inicial obtenida, en caso de que sea distinta de cero
-            iPosicionInicial = sfdGuardar.FileName.LastIndexOf("\") + 1
+            iPosicionInicial = sfdGuardar.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1
 
             'Para obtener el número de caracteres que debemos obtener del bloque, lo calculamos a partir de la longitud del archivo menos la
             'posición inicial calculada menos 5. Debemos restar esos 5 caracteres por la extensión (.html)
@@ -174,11 +174,13 @@ Public Class frmExportar
                 ' Each pass removes one empty paragraph left by a blank line, plus the line break
                 ' that followed it. Example: "a", blank, "b" becomes "<p>a</p>", "<p></p>",
                 ' "<p>b</p>", and the pass leaves "<p>a</p>" and "<p>b</p>" on consecutive lines.
+                ' An empty last paragraph has no line break after it: the one before it goes, so
+                ' the page ends with the last paragraph that has text.
                 While sCodigo.IndexOf("<p></p>") > -1
                     iIndex = sCodigo.IndexOf("<p></p>")
                     sCodigo = sCodigo.Remove(iIndex, 7)
                     If iIndex + 1 > sCodigo.Length - 1 Then
-                        sCodigo = sCodigo.Remove(iIndex, 1)
+                        sCodigo = sCodigo.TrimEnd(ControlChars.Cr, ControlChars.Lf)
                     Else
                         sCodigo = sCodigo.Remove(iIndex, 2)
                     End If
