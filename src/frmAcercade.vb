@@ -1,5 +1,18 @@
 Public NotInheritable Class frmAcercade
 
+    ''' <summary>
+    ''' Abre la dirección en el navegador por defecto. Mono no abre una dirección web por el shell
+    ''' (Process.Start falla con "Cannot find the specified file"), así que allí se la pasa a
+    ''' xdg-open.
+    ''' </summary>
+    Private Sub abrirEnlace(ByVal sDireccion As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", sDireccion)
+        Else
+            Process.Start(sDireccion)
+        End If
+    End Sub
+
     Private Sub acercaDe_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'la version la cogemos directamente aqui con My.Application.Info.Version.ToString
@@ -14,15 +27,15 @@ Public NotInheritable Class frmAcercade
     End Sub
 
     Private Sub llEnlace_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llEnlaceIxtavel.LinkClicked
-        ' Opens the default browser through shell execution, the .NET Framework default.
-        Process.Start("http://texttohtml.codeplex.com")
+        ' Opens the default browser (see abrirEnlace).
+        abrirEnlace("http://texttohtml.codeplex.com")
     End Sub
 
     Private Sub llIconoPrincipal_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llIconoPrincipal.LinkClicked
-        Process.Start("http://www.oxygen-icons.org")
+        abrirEnlace("http://www.oxygen-icons.org")
     End Sub
 
     Private Sub llblFatcow_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles llblFatcow.LinkClicked
-        Process.Start("http://www.fatcow.com/free-icons/")
+        abrirEnlace("http://www.fatcow.com/free-icons/")
     End Sub
 End Class
