@@ -166,7 +166,9 @@ Public Class frmExportar
             If chkSaltoLinea.Checked Then
                 Dim iIndex As Integer = -1
                 ' The text is wrapped by opening a paragraph at the start, closing one at the end,
-                ' and splitting at every line break.
+                ' and splitting at every line break. Under Mono a line typed into a TextBox ends in a
+                ' bare line feed, so every line break is first turned into vbNewLine.
+                sCodigo = sCodigo.Replace(vbNewLine, vbLf).Replace(vbLf, vbNewLine)
                 sCodigo = "<p>" & sCodigo
                 sCodigo = sCodigo.Replace(vbNewLine, "</p>" & vbNewLine & "<p>")
                 sCodigo &= "</p>"

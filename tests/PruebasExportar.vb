@@ -13,7 +13,8 @@ Public Class PruebasExportar
         IO.Directory.CreateDirectory(sCarpeta)
         MySettings.Default.bPreservarHTML = False
         fPrincipal.Show()
-        fPrincipal.txtTexto.Text = "uno" & vbNewLine & vbNewLine & "dos" & vbNewLine
+        ' Los saltos de línea que da teclear en un TextBox bajo Mono: vbLf.
+        fPrincipal.txtTexto.Text = "uno" & vbLf & vbLf & "dos" & vbLf
     End Sub
 
     ''' <summary>
