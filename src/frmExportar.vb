@@ -93,7 +93,7 @@ Public Class frmExportar
             Dim iPosicionInicial As Integer = -1
             ' With no typed title, the file name is used without its folder or extension. Example:
             ' "C:\web\pagina.html" gives a start of 6 + 1 = 7 and a count of 18 - 7 - 5 = 6, so
-            ' "pagina". The count assumes the name ends in the five characters ".html". Without a
+            ' "pagina". The count leaves out the name's extension, whatever its length. Without a
             ' folder separator (the backslash on Windows, "/" under Mono) the start is 0.
             Dim iCantidad As Integer = 0
 
@@ -101,8 +101,8 @@ Public Class frmExportar
             iPosicionInicial = sfdGuardar.FileName.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1
 
             'Para obtener el número de caracteres que debemos obtener del bloque, lo calculamos a partir de la longitud del archivo menos la
-            'posición inicial calculada menos 5. Debemos restar esos 5 caracteres por la extensión (.html)
-            iCantidad = sfdGuardar.FileName.Length - iPosicionInicial - 5
+            'posición inicial calculada menos la longitud de la extensión (5 en .html)
+            iCantidad = sfdGuardar.FileName.Length - iPosicionInicial - IO.Path.GetExtension(sfdGuardar.FileName).Length
 
             'Obtenemos la subcadena
             sTitulo = sfdGuardar.FileName.Substring(iPosicionInicial, iCantidad)
@@ -155,7 +155,7 @@ Public Class frmExportar
         'Comprobamos si se ha indicado algún fichero
         If txtFichero.Text <> Nothing Then
             'Creamos el objeto stream para salvar el objeto
-            Dim swFichero As StreamWriter
+            Dim swFichero As StreamWriter = Nothing
             'Declaramos la variable que contendrá el código
             Dim sCodigo As String = Nothing
 
@@ -177,13 +177,14 @@ Public Class frmExportar
                 ' that followed it. Example: "a", blank, "b" becomes "<p>a</p>", "<p></p>",
                 ' "<p>b</p>", and the pass leaves "<p>a</p>" and "<p>b</p>" on consecutive lines.
                 ' An empty last paragraph has no line break after it: the one before it goes, so
-                ' the page ends with the last paragraph that has text.
+                ' the page ends with the last paragraph that has text. An empty paragraph typed
+                ' within a line has no line break after it, so only the paragraph goes.
                 While sCodigo.IndexOf("<p></p>") > -1
                     iIndex = sCodigo.IndexOf("<p></p>")
                     sCodigo = sCodigo.Remove(iIndex, 7)
                     If iIndex + 1 > sCodigo.Length - 1 Then
                         sCodigo = sCodigo.TrimEnd(ControlChars.Cr, ControlChars.Lf)
-                    Else
+                    ElseIf sCodigo.Substring(iIndex, 2) = vbNewLine Then
                         sCodigo = sCodigo.Remove(iIndex, 2)
                     End If
                 End While
@@ -221,10 +222,12 @@ Public Class frmExportar
                     swFichero.Dispose()
 
                     'Informamos
-                    MessageBox.Show("El fichero se ha guardado correctamente", "Exportación terminada", MessageBoxButtons.OK, MessageBoxIcon.Question)
+                    MessageBox.Show("El fichero se ha guardado correctamente", "Exportación terminada", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             Catch ex As Exception
-                ' Only the overwrite check and the file writing are inside this handler.
+                ' Only the overwrite check and the file writing are inside this handler. A file
+                ' left open by a failed write is closed here.
+                If swFichero IsNot Nothing Then swFichero.Dispose()
                 MessageBox.Show("Ocurrió un error al guardar :" & txtFichero.Text & "." & vbNewLine & _
                                 "Verifica que tienes permiso de escritura sobre el mismo.", _
                                 "Error al exportar", _

@@ -11,10 +11,11 @@ Public Class PruebasExportar
 
     Public Sub New()
         IO.Directory.CreateDirectory(sCarpeta)
-        MySettings.Default.bPreservarHTML = False
+        MySettings.Default.bPreservarHTML = True
         fPrincipal.Show()
-        ' Los saltos de línea que da teclear en un TextBox bajo Mono: vbLf.
-        fPrincipal.txtTexto.Text = "uno" & vbLf & vbLf & "dos" & vbLf
+        ' Los saltos de línea que da teclear en un TextBox bajo Mono: vbLf. El párrafo vacío escrito
+        ' dentro de la línea se quita sin llevarse el texto de al lado.
+        fPrincipal.txtTexto.Text = "uno<p></p>" & vbLf & vbLf & "dos" & vbLf
     End Sub
 
     ''' <summary>
