@@ -72,8 +72,9 @@ Public Class cIdiomas
     End Sub
 
     Public Function cargarFichero(ByVal sFichero As String) As EnEstado
+        Dim srLecturaFichero As IO.StreamReader = Nothing
         Try
-            Dim srLecturaFichero As IO.StreamReader = New IO.StreamReader(sFichero)
+            srLecturaFichero = New IO.StreamReader(sFichero)
             Dim sLinea As String
             Do Until srLecturaFichero.EndOfStream
                 sLinea = srLecturaFichero.ReadLine
@@ -84,6 +85,7 @@ Public Class cIdiomas
 
             Return EnEstado.Bien
         Catch exError As Exception
+            If srLecturaFichero IsNot Nothing Then srLecturaFichero.Close()
             MessageBox.Show("No se pudo cargar el fichero de idioma." & ControlChars.NewLine & " Se utilizará el idioma por defecto", "Atención", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return EnEstado.UnError
         End Try

@@ -55,8 +55,8 @@ Public Class frmConfiguracion
             frmPrincipal.cargarEstilo()
         End If
 
-        ' Idioma
-        If My.Settings.sIdioma <> Me.cmbIdiomas.Text Then
+        ' Idioma (sin ninguno elegido se conserva el guardado)
+        If Me.cmbIdiomas.Text <> Nothing AndAlso My.Settings.sIdioma <> Me.cmbIdiomas.Text Then
             My.Settings.sIdioma = Me.cmbIdiomas.Text
             frmPrincipal.cargarIdioma()
         End If
@@ -84,9 +84,9 @@ Public Class frmConfiguracion
                     ByVal e As System.EventArgs) Handles Me.Load
         ' Cargamos la lista de idiomas y configuramos otras opciones
         Me.cargarListaIdiomas()
-        Me.btnAplicar.Enabled = False
         Me.chkHTML.Checked = My.Settings.bPreservarHTML
         Me.fdFuente.Font = My.Settings.fFuente
+        Me.btnAplicar.Enabled = False
     End Sub
 
     Private Sub btnCancelar_Click(ByVal sender As System.Object, _
