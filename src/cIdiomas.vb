@@ -26,7 +26,7 @@ Public Class cIdiomas
     ''' <summary>
     ''' There is one slot per EnDatos value from Idioma to Fecha.
     ''' </summary>
-    Private arsDatos(3) As String
+    Private arsDatos(EnDatos.Fecha) As String
     Private bFinalizada As Boolean = False
 
 #Region "Constructor/destructor"
